@@ -31,11 +31,10 @@ Public Class Form1
         SND_APPLICATION = &H80
     End Enum
 
-    <DllImport("winmm.dll", EntryPoint:="PlaySound", _
-        CharSet:=CharSet.Auto)> _
       Private Shared Function PlaySound(ByVal pszSound As String, _
       ByVal hmod As IntPtr, ByVal fdwSound As PlaySoundFlags) _
       As Boolean
+        Return winmm.PlaySound(pszSound, hmod, fdwSound)
     End Function
 
 
