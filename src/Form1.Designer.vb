@@ -116,7 +116,7 @@ Partial Class Form1
         Me.Labelm.ForeColor = System.Drawing.Color.Black
         Me.Labelm.Location = New System.Drawing.Point(60, 40)
         Me.Labelm.Name = "Labelm"
-        Me.Labelm.Size = New System.Drawing.Size(56, 30)
+        Me.Labelm.Size = New System.Drawing.Size(56, 43)
         Me.Labelm.TabIndex = 0
         Me.Labelm.Text = "00"
         Me.Labelm.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -127,7 +127,7 @@ Partial Class Form1
         Me.Labels.ForeColor = System.Drawing.Color.Black
         Me.Labels.Location = New System.Drawing.Point(132, 40)
         Me.Labels.Name = "Labels"
-        Me.Labels.Size = New System.Drawing.Size(56, 30)
+        Me.Labels.Size = New System.Drawing.Size(56, 43)
         Me.Labels.TabIndex = 1
         Me.Labels.Text = "00"
         Me.Labels.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -138,7 +138,7 @@ Partial Class Form1
         Me.Labelkugiri.ForeColor = System.Drawing.Color.Black
         Me.Labelkugiri.Location = New System.Drawing.Point(117, 40)
         Me.Labelkugiri.Name = "Labelkugiri"
-        Me.Labelkugiri.Size = New System.Drawing.Size(16, 24)
+        Me.Labelkugiri.Size = New System.Drawing.Size(16, 43)
         Me.Labelkugiri.TabIndex = 2
         Me.Labelkugiri.Text = ":"
         Me.Labelkugiri.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -331,7 +331,7 @@ Partial Class Form1
         Me.Labelkugiri2.ForeColor = System.Drawing.Color.DimGray
         Me.Labelkugiri2.Location = New System.Drawing.Point(71, 16)
         Me.Labelkugiri2.Name = "Labelkugiri2"
-        Me.Labelkugiri2.Size = New System.Drawing.Size(16, 24)
+        Me.Labelkugiri2.Size = New System.Drawing.Size(16, 43)
         Me.Labelkugiri2.TabIndex = 2
         Me.Labelkugiri2.Text = ":"
         Me.Labelkugiri2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -342,7 +342,7 @@ Partial Class Form1
         Me.Labels2.ForeColor = System.Drawing.Color.DimGray
         Me.Labels2.Location = New System.Drawing.Point(88, 16)
         Me.Labels2.Name = "Labels2"
-        Me.Labels2.Size = New System.Drawing.Size(56, 30)
+        Me.Labels2.Size = New System.Drawing.Size(56, 43)
         Me.Labels2.TabIndex = 1
         Me.Labels2.Text = "00"
         Me.Labels2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -353,7 +353,7 @@ Partial Class Form1
         Me.Labelm2.ForeColor = System.Drawing.Color.DimGray
         Me.Labelm2.Location = New System.Drawing.Point(14, 16)
         Me.Labelm2.Name = "Labelm2"
-        Me.Labelm2.Size = New System.Drawing.Size(56, 30)
+        Me.Labelm2.Size = New System.Drawing.Size(56, 43)
         Me.Labelm2.TabIndex = 0
         Me.Labelm2.Text = "00"
         Me.Labelm2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -363,7 +363,7 @@ Partial Class Form1
         Me.Labelstatus.ForeColor = System.Drawing.Color.DimGray
         Me.Labelstatus.Location = New System.Drawing.Point(138, 68)
         Me.Labelstatus.Name = "Labelstatus"
-        Me.Labelstatus.Size = New System.Drawing.Size(60, 10)
+        Me.Labelstatus.Size = New System.Drawing.Size(60, 13)
         Me.Labelstatus.TabIndex = 18
         Me.Labelstatus.Text = "Label1"
         Me.Labelstatus.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -1083,45 +1083,44 @@ Public Class Form1
 
     Private Sub Buttonf1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonf1.Click
 
-        ' The click is sent as a key press so that it takes the same path as the F-key in
-        ' Form1_KeyDown.
-        SendKeys.Send("{F1}")
+        ' The click takes the same path as the F-key in Form1_KeyDown.
+        Form1_KeyDown(sender, New KeyEventArgs(Keys.F1))
     End Sub
 
     Private Sub Buttonf2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonf2.Click
 
-        SendKeys.Send("{F2}")
+        Form1_KeyDown(sender, New KeyEventArgs(Keys.F2))
     End Sub
 
     Private Sub Buttonf3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonf3.Click
 
-        SendKeys.Send("{F3}")
+        Form1_KeyDown(sender, New KeyEventArgs(Keys.F3))
     End Sub
 
     Private Sub Buttonf4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonf4.Click
 
-        SendKeys.Send("{F4}")
+        Form1_KeyDown(sender, New KeyEventArgs(Keys.F4))
     End Sub
 
 
     Private Sub Buttonf5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonf5.Click
 
-        SendKeys.Send("{F5}")
+        Form1_KeyDown(sender, New KeyEventArgs(Keys.F5))
     End Sub
 
     Private Sub Buttonf6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonf6.Click
 
-        SendKeys.Send("{F6}")
+        Form1_KeyDown(sender, New KeyEventArgs(Keys.F6))
     End Sub
 
     Private Sub Buttonf7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonf7.Click
 
-        SendKeys.Send("{F7}")
+        Form1_KeyDown(sender, New KeyEventArgs(Keys.F7))
     End Sub
 
     Private Sub Buttonf8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonf8.Click
 
-        SendKeys.Send("{F8}")
+        Form1_KeyDown(sender, New KeyEventArgs(Keys.F8))
     End Sub
 
     Private Sub Buttoncolor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttoncolor.Click
@@ -1138,12 +1137,12 @@ Public Class Form1
 
     Private Sub Buttonf9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonf9.Click
 
-        SendKeys.Send("{F9}")
+        Form1_KeyDown(sender, New KeyEventArgs(Keys.F9))
     End Sub
 
     Private Sub Buttonf10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonf10.Click
 
-        SendKeys.Send("{F10}")
+        Form1_KeyDown(sender, New KeyEventArgs(Keys.F10))
     End Sub
 
 #End Region

@@ -31,8 +31,9 @@ Public Class Form2
         F1.f2t = Me.Top
         F1.f2l = Me.Left
         F1.pi()
-        ' Hide rather than Close keeps this instance and its check states for the next opening.
-        Me.Hide()
+        ' Setting DialogResult ends ShowDialog without disposing, so this instance keeps its check
+        ' states for the next opening.
+        Me.DialogResult = DialogResult.OK
 
 
     End Sub
