@@ -114,7 +114,7 @@ Partial Class Form1
         '
         Me.Labelm.Font = New System.Drawing.Font("Times New Roman", 27.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Labelm.ForeColor = System.Drawing.Color.Black
-        Me.Labelm.Location = New System.Drawing.Point(60, 40)
+        Me.Labelm.Location = New System.Drawing.Point(60, 34)
         Me.Labelm.Name = "Labelm"
         Me.Labelm.Size = New System.Drawing.Size(56, 43)
         Me.Labelm.TabIndex = 0
@@ -125,7 +125,7 @@ Partial Class Form1
         '
         Me.Labels.Font = New System.Drawing.Font("Times New Roman", 27.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Labels.ForeColor = System.Drawing.Color.Black
-        Me.Labels.Location = New System.Drawing.Point(132, 40)
+        Me.Labels.Location = New System.Drawing.Point(132, 34)
         Me.Labels.Name = "Labels"
         Me.Labels.Size = New System.Drawing.Size(56, 43)
         Me.Labels.TabIndex = 1
@@ -136,7 +136,7 @@ Partial Class Form1
         '
         Me.Labelkugiri.Font = New System.Drawing.Font("Times New Roman", 27.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Labelkugiri.ForeColor = System.Drawing.Color.Black
-        Me.Labelkugiri.Location = New System.Drawing.Point(117, 40)
+        Me.Labelkugiri.Location = New System.Drawing.Point(117, 31)
         Me.Labelkugiri.Name = "Labelkugiri"
         Me.Labelkugiri.Size = New System.Drawing.Size(16, 43)
         Me.Labelkugiri.TabIndex = 2
@@ -329,7 +329,7 @@ Partial Class Form1
         '
         Me.Labelkugiri2.Font = New System.Drawing.Font("Times New Roman", 27.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Labelkugiri2.ForeColor = System.Drawing.Color.DimGray
-        Me.Labelkugiri2.Location = New System.Drawing.Point(71, 16)
+        Me.Labelkugiri2.Location = New System.Drawing.Point(71, 7)
         Me.Labelkugiri2.Name = "Labelkugiri2"
         Me.Labelkugiri2.Size = New System.Drawing.Size(16, 43)
         Me.Labelkugiri2.TabIndex = 2
@@ -340,7 +340,7 @@ Partial Class Form1
         '
         Me.Labels2.Font = New System.Drawing.Font("Times New Roman", 27.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Labels2.ForeColor = System.Drawing.Color.DimGray
-        Me.Labels2.Location = New System.Drawing.Point(88, 16)
+        Me.Labels2.Location = New System.Drawing.Point(88, 10)
         Me.Labels2.Name = "Labels2"
         Me.Labels2.Size = New System.Drawing.Size(56, 43)
         Me.Labels2.TabIndex = 1
@@ -351,7 +351,7 @@ Partial Class Form1
         '
         Me.Labelm2.Font = New System.Drawing.Font("Times New Roman", 27.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Labelm2.ForeColor = System.Drawing.Color.DimGray
-        Me.Labelm2.Location = New System.Drawing.Point(14, 16)
+        Me.Labelm2.Location = New System.Drawing.Point(14, 10)
         Me.Labelm2.Name = "Labelm2"
         Me.Labelm2.Size = New System.Drawing.Size(56, 43)
         Me.Labelm2.TabIndex = 0
@@ -361,7 +361,7 @@ Partial Class Form1
         'Labelstatus
         '
         Me.Labelstatus.ForeColor = System.Drawing.Color.DimGray
-        Me.Labelstatus.Location = New System.Drawing.Point(138, 68)
+        Me.Labelstatus.Location = New System.Drawing.Point(138, 67)
         Me.Labelstatus.Name = "Labelstatus"
         Me.Labelstatus.Size = New System.Drawing.Size(60, 13)
         Me.Labelstatus.TabIndex = 18
