@@ -573,16 +573,16 @@ Public Class Form1
 
             Case Keys.Delete
 
-                set0()
+                If Buttonreset.Enabled = True Then set0()
 
             Case Keys.Back
 
-                set0()
+                If Buttonreset.Enabled = True Then set0()
 
             Case Keys.Enter
 
                 '略
-                bs()
+                If Buttonstart.Enabled = True Then bs()
 
             Case Keys.F1
 
@@ -656,7 +656,7 @@ Public Class Form1
 
         ' The first digit of a new entry clears everything through set0, including m and s while a
         ' preset is being edited.
-        If keta = 1 Then
+        If (keta = 1) And (Buttonreset.Enabled = True) Then
             set0()
         End If
 

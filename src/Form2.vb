@@ -64,6 +64,7 @@ Public Class Form2
             Label3.Text = Path.GetFileName(my_OpenFileDiaog.FileName)
 
         End If
+        my_OpenFileDiaog.Dispose()
         F1.pi()
 
     End Sub

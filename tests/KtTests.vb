@@ -75,6 +75,8 @@ Public Class KtTests
         Assert.False(f.Button1.Enabled)
         Assert.False(f.Buttonreset.Enabled)
         Assert.False(f.Buttonset.Enabled)
+        Press(f, Keys.Delete, Keys.D5)
+        Assert.Equal("00:02", Shown(f))
         Tick(f)
         Assert.Equal("00:01", Shown(f))
         Press(f, Keys.Enter)
@@ -111,7 +113,8 @@ Public Class KtTests
     <Fact>
     Sub Job06_PresetOpensEditsStoresAndLoads()
         f = Start()
-        Press(f, Keys.F3)
+        Press(f, Keys.D1, Keys.F3, Keys.Enter)
+        Assert.False(f.Timer1.Enabled)
         Assert.True(f.Panel1.Visible)
         Assert.Equal("F3", f.Labelstatus.Text)
         Press(f, Keys.D0, Keys.D1, Keys.D0, Keys.D5)
