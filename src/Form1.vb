@@ -1,5 +1,3 @@
-Imports System.Runtime.InteropServices
-
 Public Class Form1
 
     Public Sub New()
@@ -31,7 +29,7 @@ Public Class Form1
         SND_APPLICATION = &H80
     End Enum
 
-      Private Shared Function PlaySound(ByVal pszSound As String, _
+    Private Shared Function PlaySound(ByVal pszSound As String, _
       ByVal hmod As IntPtr, ByVal fdwSound As PlaySoundFlags) _
       As Boolean
         Return winmm.PlaySound(pszSound, hmod, fdwSound)
